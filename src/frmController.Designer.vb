@@ -32,11 +32,11 @@ Partial Class frmController
         Me.lblCourt2Team2 = New System.Windows.Forms.Label
         Me.lblCourt1Team2 = New System.Windows.Forms.Label
         Me.tmrReg = New System.Windows.Forms.Timer(Me.components)
-        Me.lednCourt1Team1 = New MD.LED.LEDNumber
-        Me.lednCourt2Team1 = New MD.LED.LEDNumber
-        Me.lednPeriod = New MD.LED.LEDNumber
-        Me.ledtPeriodTime = New MD.LED.LEDTime
-        Me.MyHighlight = New MD.Common.Highlight
+        Me.lednCourt1Team1 = New GALRARIX.LED.LEDNumber
+        Me.lednCourt2Team1 = New GALRARIX.LED.LEDNumber
+        Me.lednPeriod = New GALRARIX.LED.LEDNumber
+        Me.ledtPeriodTime = New GALRARIX.LED.LEDTime
+        Me.MyHighlight = New GALRARIX.Common.Highlight
         Me.tmrClocks = New System.Windows.Forms.Timer(Me.components)
         Me.lblPossCourt2 = New System.Windows.Forms.Label
         Me.picTeamLogoVisitor = New System.Windows.Forms.PictureBox
@@ -48,15 +48,15 @@ Partial Class frmController
         Me.lblPossCourt1 = New System.Windows.Forms.Label
         Me.lblCourt1 = New System.Windows.Forms.Label
         Me.lblCreatedBy = New System.Windows.Forms.Label
-        Me.lednCourt2Team2 = New MD.LED.LEDNumber
-        Me.lednCourt1Team2 = New MD.LED.LEDNumber
+        Me.lednCourt2Team2 = New GALRARIX.LED.LEDNumber
+        Me.lednCourt1Team2 = New GALRARIX.LED.LEDNumber
         Me.lblPeriod = New System.Windows.Forms.Label
         Me.shpOuter = New Microsoft.VisualBasic.PowerPacks.RectangleShape
         Me.ShapeContainer1 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer
         Me.shpInner = New Microsoft.VisualBasic.PowerPacks.RectangleShape
         Me.btnPeriodStartStop = New System.Windows.Forms.Button
         Me.btnPeriodReset = New System.Windows.Forms.Button
-        Me.tsPeriodTime = New MD.Options.TimeSelect
+        Me.tsPeriodTime = New GALRARIX.Options.TimeSelect
         Me.btnPeriodSet = New System.Windows.Forms.Button
         Me.btnCourt1Team1Plus1 = New System.Windows.Forms.Button
         Me.btnCourt1Team1Minus1 = New System.Windows.Forms.Button
@@ -168,7 +168,7 @@ Partial Class frmController
         'lednCourt1Team1
         '
         Me.lednCourt1Team1.BackColor = System.Drawing.Color.Black
-        Me.lednCourt1Team1.DigitType = MD.LED.LEDTypeEnum.Segments
+        Me.lednCourt1Team1.DigitType = GALRARIX.LED.LEDTypeEnum.Segments
         Me.lednCourt1Team1.FontDigitFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lednCourt1Team1.FontSize = 70
         Me.lednCourt1Team1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -185,7 +185,7 @@ Partial Class frmController
         'lednCourt2Team1
         '
         Me.lednCourt2Team1.BackColor = System.Drawing.Color.Black
-        Me.lednCourt2Team1.DigitType = MD.LED.LEDTypeEnum.Segments
+        Me.lednCourt2Team1.DigitType = GALRARIX.LED.LEDTypeEnum.Segments
         Me.lednCourt2Team1.FontDigitFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lednCourt2Team1.FontSize = 70
         Me.lednCourt2Team1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -202,7 +202,7 @@ Partial Class frmController
         'lednPeriod
         '
         Me.lednPeriod.BackColor = System.Drawing.Color.Black
-        Me.lednPeriod.DigitType = MD.LED.LEDTypeEnum.Segments
+        Me.lednPeriod.DigitType = GALRARIX.LED.LEDTypeEnum.Segments
         Me.lednPeriod.FontDigitFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lednPeriod.FontSize = 70
         Me.lednPeriod.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -219,7 +219,7 @@ Partial Class frmController
         'ledtPeriodTime
         '
         Me.ledtPeriodTime.BackColor = System.Drawing.Color.Black
-        Me.ledtPeriodTime.DigitType = MD.LED.LEDTypeEnum.Segments
+        Me.ledtPeriodTime.DigitType = GALRARIX.LED.LEDTypeEnum.Segments
         Me.ledtPeriodTime.FontDigitFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ledtPeriodTime.FontSize = 70
         Me.ledtPeriodTime.ForeColor = System.Drawing.Color.Red
@@ -235,7 +235,7 @@ Partial Class frmController
         Me.ledtPeriodTime.Spacing = 10
         Me.ledtPeriodTime.TabIndex = 0
         Me.ledtPeriodTime.Text = "59:59"
-        Me.ledtPeriodTime.TextMode = MD.LED.LEDTime.TextModeEnum.Interpreted
+        Me.ledtPeriodTime.TextMode = GALRARIX.LED.LEDTime.TextModeEnum.Interpreted
         '
         'MyHighlight
         '
@@ -369,7 +369,7 @@ Partial Class frmController
         'lednCourt2Team2
         '
         Me.lednCourt2Team2.BackColor = System.Drawing.Color.Black
-        Me.lednCourt2Team2.DigitType = MD.LED.LEDTypeEnum.Segments
+        Me.lednCourt2Team2.DigitType = GALRARIX.LED.LEDTypeEnum.Segments
         Me.lednCourt2Team2.FontDigitFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lednCourt2Team2.FontSize = 70
         Me.lednCourt2Team2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -386,7 +386,7 @@ Partial Class frmController
         'lednCourt1Team2
         '
         Me.lednCourt1Team2.BackColor = System.Drawing.Color.Black
-        Me.lednCourt1Team2.DigitType = MD.LED.LEDTypeEnum.Segments
+        Me.lednCourt1Team2.DigitType = GALRARIX.LED.LEDTypeEnum.Segments
         Me.lednCourt1Team2.FontDigitFont = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lednCourt1Team2.FontSize = 70
         Me.lednCourt1Team2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -788,11 +788,11 @@ Partial Class frmController
     Friend WithEvents lblCourt2Team2 As System.Windows.Forms.Label
     Friend WithEvents lblCourt1Team2 As System.Windows.Forms.Label
     Friend WithEvents tmrReg As System.Windows.Forms.Timer
-    Friend WithEvents lednCourt1Team1 As MD.LED.LEDNumber
-    Friend WithEvents lednCourt2Team1 As MD.LED.LEDNumber
-    Friend WithEvents lednPeriod As MD.LED.LEDNumber
-    Friend WithEvents ledtPeriodTime As MD.LED.LEDTime
-    Friend WithEvents MyHighlight As MD.Common.Highlight
+    Friend WithEvents lednCourt1Team1 As GALRARIX.LED.LEDNumber
+    Friend WithEvents lednCourt2Team1 As GALRARIX.LED.LEDNumber
+    Friend WithEvents lednPeriod As GALRARIX.LED.LEDNumber
+    Friend WithEvents ledtPeriodTime As GALRARIX.LED.LEDTime
+    Friend WithEvents MyHighlight As GALRARIX.Common.Highlight
     Friend WithEvents tmrClocks As System.Windows.Forms.Timer
     Friend WithEvents lblPossCourt2 As System.Windows.Forms.Label
     Friend WithEvents picTeamLogoVisitor As System.Windows.Forms.PictureBox
@@ -804,15 +804,15 @@ Partial Class frmController
     Friend WithEvents lblPossCourt1 As System.Windows.Forms.Label
     Friend WithEvents lblCourt1 As System.Windows.Forms.Label
     Friend WithEvents lblCreatedBy As System.Windows.Forms.Label
-    Friend WithEvents lednCourt2Team2 As MD.LED.LEDNumber
-    Friend WithEvents lednCourt1Team2 As MD.LED.LEDNumber
+    Friend WithEvents lednCourt2Team2 As GALRARIX.LED.LEDNumber
+    Friend WithEvents lednCourt1Team2 As GALRARIX.LED.LEDNumber
     Friend WithEvents lblPeriod As System.Windows.Forms.Label
     Friend WithEvents shpOuter As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
     Friend WithEvents shpInner As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents btnPeriodStartStop As System.Windows.Forms.Button
     Friend WithEvents btnPeriodReset As System.Windows.Forms.Button
-    Friend WithEvents tsPeriodTime As MD.Options.TimeSelect
+    Friend WithEvents tsPeriodTime As GALRARIX.Options.TimeSelect
     Friend WithEvents btnPeriodSet As System.Windows.Forms.Button
     Friend WithEvents btnCourt1Team1Plus1 As System.Windows.Forms.Button
     Friend WithEvents btnCourt1Team1Minus1 As System.Windows.Forms.Button

@@ -1,5 +1,5 @@
 Imports PowerPacks = Microsoft.VisualBasic.PowerPacks
-Imports Common = MD.Common
+Imports Common = GALRARIX.Common
 
 ''' <summary>
 ''' Operator window. Every action is forwarded to frmScoreboard, which holds the game state; this
@@ -77,7 +77,7 @@ Friend Class frmController
         Select Case True
             Case TypeOf (ActiveControl) Is TextBox
                 Return True
-            Case TypeOf (Me.ActiveControl) Is MD.Options.TimeSelect
+            Case TypeOf (Me.ActiveControl) Is GALRARIX.Options.TimeSelect
                 Return True
             Case Else
                 Return False

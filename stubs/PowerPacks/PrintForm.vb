@@ -1,0 +1,184 @@
+' Stand-in for Microsoft's Visual Basic PowerPacks (shapes and PrintForm), which can't be had here.
+Imports System.Drawing.Printing
+
+Namespace Microsoft.VisualBasic.PowerPacks.Printing
+
+    ''' <summary>
+    ''' Prints an image of a form, scaled to fit the page within its margins.
+    ''' </summary>
+    Public Class PrintForm
+        Inherits System.ComponentModel.Component
+
+        ''' <summary>
+        ''' What of the form is printed.
+        ''' </summary>
+        Public Enum PrintOption
+            ClientAreaOnly = 0
+            FullWindow = 1
+        End Enum
+
+        Private m_sDocumentName As String = "document"
+        Private m_oForm As Form
+        Private m_ePrintAction As PrintAction = PrintAction.PrintToPrinter
+        Private m_oPrinterSettings As PrinterSettings
+        Private m_sPrintFileName As String
+
+        Public Sub New(ByVal Container As System.ComponentModel.IContainer)
+            MyBase.New()
+            If Container IsNot Nothing Then Container.Add(Me)
+        End Sub
+
+        ''' <summary>
+        ''' The name the print job gets.
+        ''' </summary>
+        Public Property DocumentName() As String
+            Get
+                Return m_sDocumentName
+            End Get
+            Set(ByVal value As String)
+                m_sDocumentName = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The form printed when Print is given none.
+        ''' </summary>
+        Public Property Form() As Form
+            Get
+                Return m_oForm
+            End Get
+            Set(ByVal value As Form)
+                m_oForm = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' To the printer, to a preview window, or to the file PrintFileName.
+        ''' </summary>
+        Public Property PrintAction() As PrintAction
+            Get
+                Return m_ePrintAction
+            End Get
+            Set(ByVal value As PrintAction)
+                m_ePrintAction = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The printer and its page settings (DefaultPageSettings, e.g. Landscape). Nothing prints
+        ''' with the default printer's settings.
+        ''' </summary>
+        Public Property PrinterSettings() As PrinterSettings
+            Get
+                Return m_oPrinterSettings
+            End Get
+            Set(ByVal value As PrinterSettings)
+                m_oPrinterSettings = value
+            End Set
+        End Property
+
+        Public Property PrintFileName() As String
+            Get
+                Return m_sPrintFileName
+            End Get
+            Set(ByVal value As String)
+                m_sPrintFileName = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Prints an image of the form (Nothing: of the Form property) as PrintAction says.
+        ''' </summary>
+        Public Sub Print(ByVal Form As Form, ByVal [Option] As PrintOption)
+            Dim oForm As Form = If(Form, m_oForm)
+            If oForm Is Nothing Then Throw New ArgumentNullException("Form")
+
+            Using oImage As Bitmap = TakeImage(oForm, [Option]), oDocument As New PrintDocument
+                Dim oSettings As PrinterSettings = If(m_oPrinterSettings, New PrinterSettings)
+                If m_ePrintAction = PrintAction.PrintToFile Then
+                    ' A copy, so the held settings don't keep printing to the file.
+                    oSettings = CType(oSettings.Clone(), PrinterSettings)
+                    oSettings.PrintToFile = True
+                    oSettings.PrintFileName = m_sPrintFileName
+                End If
+                oDocument.DocumentName = m_sDocumentName
+                oDocument.PrinterSettings = oSettings
+                oDocument.DefaultPageSettings = CType(oSettings.DefaultPageSettings.Clone(), PageSettings)
+                AddHandler oDocument.PrintPage, Sub(ByVal sender As Object, ByVal e As PrintPageEventArgs)
+                                                    DrawFitted(e.Graphics, oImage, e.MarginBounds)
+                                                    e.HasMorePages = False
+                                                End Sub
+                If m_ePrintAction = PrintAction.PrintToPreview Then
+                    Using oPreview As New PrintPreviewDialog
+                        oPreview.Document = oDocument
+                        oPreview.ShowDialog(oForm)
+                    End Using
+                Else
+                    oDocument.Print()
+                End If
+            End Using
+        End Sub
+
+        ''' <summary>
+        ''' The image scaled to fit the bounds, keeping its proportions, at their top left.
+        ''' </summary>
+        Private Shared Sub DrawFitted(ByVal g As Graphics, ByVal Image As Bitmap, ByVal Bounds As Rectangle)
+            Dim fScale As Single = Math.Min(CSng(Bounds.Width / Image.Width), CSng(Bounds.Height / Image.Height))
+            g.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
+            g.DrawImage(Image, New RectangleF(Bounds.X, Bounds.Y, Image.Width * fScale, Image.Height * fScale))
+        End Sub
+
+        ''' <summary>
+        ''' An image of the form: the whole window, or its client area only.
+        ''' </summary>
+        Private Shared Function TakeImage(ByVal Form As Form, ByVal [Option] As PrintOption) As Bitmap
+            Dim oImage As Bitmap
+            If [Option] = PrintOption.FullWindow Then
+                oImage = New Bitmap(Math.Max(1, Form.Width), Math.Max(1, Form.Height))
+                Form.DrawToBitmap(oImage, New Rectangle(0, 0, oImage.Width, oImage.Height))
+                ' Where the client area lies within the window.
+                Dim oClient As Point = Form.PointToScreen(Point.Empty)
+                DrawChildren(oImage, Form, New Point(oClient.X - Form.Left, oClient.Y - Form.Top))
+            Else
+                oImage = New Bitmap(Math.Max(1, Form.ClientSize.Width), Math.Max(1, Form.ClientSize.Height))
+                Using g As Graphics = Graphics.FromImage(oImage)
+                    g.Clear(Form.BackColor)
+                    If Form.BackgroundImage IsNot Nothing Then g.DrawImage(Form.BackgroundImage, Form.ClientRectangle)
+                End Using
+                DrawChildren(oImage, Form, Point.Empty)
+            End If
+            Return oImage
+        End Function
+
+        ''' <summary>
+        ''' Draws the visible children of a control, back to front, each with its own children,
+        ''' at the given offset of the control's client area. DrawToBitmap may leave a control's
+        ''' children out (Mono), so each is drawn here.
+        ''' </summary>
+        Private Shared Sub DrawChildren(ByVal Image As Bitmap, ByVal Parent As Control, ByVal Offset As Point)
+            For i As Integer = Parent.Controls.Count - 1 To 0 Step -1
+                Dim oChild As Control = Parent.Controls(i)
+                If oChild.Visible AndAlso oChild.Width > 0 AndAlso oChild.Height > 0 Then
+                    Dim oAt As New Point(Offset.X + oChild.Left, Offset.Y + oChild.Top)
+                    Using oPart As New Bitmap(oChild.Width, oChild.Height)
+                        oChild.DrawToBitmap(oPart, New Rectangle(0, 0, oChild.Width, oChild.Height))
+                        Using g As Graphics = Graphics.FromImage(Image)
+                            ' A control shaped by a Region shows only that.
+                            If oChild.Region IsNot Nothing Then
+                                Dim oClip As Region = oChild.Region.Clone()
+                                oClip.Translate(oAt.X, oAt.Y)
+                                g.Clip = oClip
+                            End If
+                            g.DrawImage(oPart, oAt.X, oAt.Y, oPart.Width, oPart.Height)
+                        End Using
+                    End Using
+                    Dim oClient As Point = oChild.PointToScreen(Point.Empty)
+                    Dim oScreen As Point = If(oChild.Parent Is Nothing, oChild.Location, oChild.Parent.PointToScreen(oChild.Location))
+                    DrawChildren(Image, oChild, New Point(oAt.X + oClient.X - oScreen.X, oAt.Y + oClient.Y - oScreen.Y))
+                End If
+            Next
+        End Sub
+
+    End Class
+
+End Namespace
