@@ -142,8 +142,12 @@ Friend Class frmScoreboard
     End Sub
 
     'Keys
-    Private Sub frmScoreboard_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        ' As on the Control Screen, the arrows are marked as input keys so they raise KeyDown.
+    Private Sub ArrowKeys_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown, _
+        ledtPeriodTime.PreviewKeyDown, lednPeriod.PreviewKeyDown, _
+        lednCourt1Team1.PreviewKeyDown, lednCourt1Team2.PreviewKeyDown, _
+        lednCourt2Team1.PreviewKeyDown, lednCourt2Team2.PreviewKeyDown
+        ' As on the Control Screen, the arrows are marked as input keys so they raise KeyDown,
+        ' also when a display has taken the focus from a click.
         If (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right) Or (e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Then
             e.IsInputKey = True
         End If
