@@ -145,6 +145,7 @@ Public Class OptionsTests
         Wait(500)
         ' Landscape A4: the page is wider than high.
         Assert.That(IO.File.ReadAllText(sPrinted, Text.Encoding.GetEncoding(28591)), Does.Match("/MediaBox ?\[0 0 84[12](\.\d+)? 595(\.\d+)?\]"))
+        IO.File.Delete(sPrinted)
     End Sub
 
 End Class
