@@ -13,8 +13,6 @@ Namespace GALRARIX.LED
         Public Enum TextModeEnum
             ''' <summary>Split at ':' into Parts, each right-aligned in its own places.</summary>
             Interpreted = 0
-            ''' <summary>Drawn character by character as it is, each ':' a separator.</summary>
-            Plain = 1
         End Enum
 
         Private m_iPaddingSeparator As Integer
@@ -84,7 +82,7 @@ Namespace GALRARIX.LED
         End Property
 
         Protected Overrides Function Places() As String
-            If m_eTextMode = TextModeEnum.Plain OrElse m_alParts.Length = 0 Then Return Text
+            If m_alParts.Length = 0 Then Return Text
 
             ' The Text's pieces fill the parts from the right, so "45" with two parts is seconds. A
             ' longer piece gets more places rather than being cut.

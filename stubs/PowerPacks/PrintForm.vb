@@ -14,7 +14,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         ''' </summary>
         Public Enum PrintOption
             ClientAreaOnly = 0
-            FullWindow = 1
         End Enum
 
         Private m_sDocumentName As String = "document"
@@ -87,13 +86,14 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Property
 
         ''' <summary>
-        ''' Prints an image of the form (Nothing: of the Form property) as PrintAction says.
+        ''' Prints an image of the form's client area (the one PrintOption there is; Form Nothing:
+        ''' the Form property's) as PrintAction says.
         ''' </summary>
         Public Sub Print(ByVal Form As Form, ByVal [Option] As PrintOption)
             Dim oForm As Form = If(Form, m_oForm)
             If oForm Is Nothing Then Throw New ArgumentNullException("Form")
 
-            Using oImage As Bitmap = TakeImage(oForm, [Option]), oDocument As New PrintDocument
+            Using oImage As Bitmap = TakeImage(oForm), oDocument As New PrintDocument
                 Dim oSettings As PrinterSettings = If(m_oPrinterSettings, New PrinterSettings)
                 If m_ePrintAction = PrintAction.PrintToFile Then
                     ' A copy, so the held settings don't keep printing to the file.
@@ -129,24 +129,15 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         ''' <summary>
-        ''' An image of the form: the whole window, or its client area only.
+        ''' An image of the form's client area.
         ''' </summary>
-        Private Shared Function TakeImage(ByVal Form As Form, ByVal [Option] As PrintOption) As Bitmap
-            Dim oImage As Bitmap
-            If [Option] = PrintOption.FullWindow Then
-                oImage = New Bitmap(Math.Max(1, Form.Width), Math.Max(1, Form.Height))
-                Form.DrawToBitmap(oImage, New Rectangle(0, 0, oImage.Width, oImage.Height))
-                ' Where the client area lies within the window.
-                Dim oClient As Point = Form.PointToScreen(Point.Empty)
-                DrawChildren(oImage, Form, New Point(oClient.X - Form.Left, oClient.Y - Form.Top))
-            Else
-                oImage = New Bitmap(Math.Max(1, Form.ClientSize.Width), Math.Max(1, Form.ClientSize.Height))
-                Using g As Graphics = Graphics.FromImage(oImage)
-                    g.Clear(Form.BackColor)
-                    If Form.BackgroundImage IsNot Nothing Then g.DrawImage(Form.BackgroundImage, Form.ClientRectangle)
-                End Using
-                DrawChildren(oImage, Form, Point.Empty)
-            End If
+        Private Shared Function TakeImage(ByVal Form As Form) As Bitmap
+            Dim oImage As New Bitmap(Math.Max(1, Form.ClientSize.Width), Math.Max(1, Form.ClientSize.Height))
+            Using g As Graphics = Graphics.FromImage(oImage)
+                g.Clear(Form.BackColor)
+                If Form.BackgroundImage IsNot Nothing Then g.DrawImage(Form.BackgroundImage, Form.ClientRectangle)
+            End Using
+            DrawChildren(oImage, Form, Point.Empty)
             Return oImage
         End Function
 

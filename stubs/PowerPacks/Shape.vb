@@ -9,6 +9,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
     Public MustInherit Class Shape
 
         Private m_sName As String = ""
+        ' The container that draws the shape; Nothing until it is added to one.
         Private m_oParent As ShapeContainer
 
         Public Event Enter As EventHandler
@@ -21,15 +22,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Set(ByVal value As String)
                 m_sName = value
             End Set
-        End Property
-
-        ''' <summary>
-        ''' The container that draws the shape; Nothing until it is added to one.
-        ''' </summary>
-        Public ReadOnly Property Parent() As ShapeContainer
-            Get
-                Return m_oParent
-            End Get
         End Property
 
         Friend Sub SetParent(ByVal Container As ShapeContainer)
