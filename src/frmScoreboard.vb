@@ -512,11 +512,8 @@ Friend Class frmScoreboard
         m_iPossession(iCourt) = iTeam
         For Each oForm As Form In New Form() {Me, frmController}
             For iArrow As Integer = 1 To 2
-                If iArrow = iTeam Then
-                    oForm.Controls("lblPossCourt" & iCourt & "Team" & iArrow).ForeColor = SBOptions.Color("PossLights")
-                Else
-                    oForm.Controls("lblPossCourt" & iCourt & "Team" & iArrow).ForeColor = SBOptions.Color("NumberBackground")
-                End If
+                oForm.Controls("lblPossCourt" & iCourt & "Team" & iArrow).ForeColor = _
+                    SBOptions.Color(If(iArrow = iTeam, "PossLights", "NumberBackground"))
             Next
         Next
     End Sub

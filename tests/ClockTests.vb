@@ -6,17 +6,7 @@ Imports GALRARIX.Timing
 ''' </summary>
 <TestFixture>
 Public Class ClockTests
-
-    <SetUp>
-    Public Sub StartProgram()
-        StartFirstRun()
-        Controller().Show()
-    End Sub
-
-    <TearDown>
-    Public Sub EndProgram()
-        StopProgram()
-    End Sub
+    Inherits ControlScreenFixture
 
     <Test>
     Public Sub PeriodClockRunsStopsResetsIsSetAndStopsAtZero()

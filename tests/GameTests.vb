@@ -5,17 +5,7 @@ Imports Basketball_Scoreboard_Dual
 ''' </summary>
 <TestFixture>
 Public Class GameTests
-
-    <SetUp>
-    Public Sub StartProgram()
-        StartFirstRun()
-        Controller().Show()
-    End Sub
-
-    <TearDown>
-    Public Sub EndProgram()
-        StopProgram()
-    End Sub
+    Inherits ControlScreenFixture
 
     <Test>
     Public Sub ScoreButtonsCountOnBothWindowsWithinTheDisplayRange()

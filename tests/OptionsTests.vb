@@ -6,17 +6,7 @@ Imports GALRARIX.LED
 ''' </summary>
 <TestFixture>
 Public Class OptionsTests
-
-    <SetUp>
-    Public Sub StartProgram()
-        StartFirstRun()
-        Controller().Show()
-    End Sub
-
-    <TearDown>
-    Public Sub EndProgram()
-        StopProgram()
-    End Sub
+    Inherits ControlScreenFixture
 
     <Test>
     Public Sub ChangesOnEveryTabShowOnBothWindowsAfterOkAndAfterARestart()

@@ -120,3 +120,21 @@ Friend Module TestSupport
     End Sub
 
 End Module
+
+''' <summary>
+''' Each test starts from a first run with the Control Screen shown, and ends the windows after.
+''' </summary>
+Public MustInherit Class ControlScreenFixture
+
+    <SetUp>
+    Public Sub StartProgram()
+        StartFirstRun()
+        Controller().Show()
+    End Sub
+
+    <TearDown>
+    Public Sub EndProgram()
+        StopProgram()
+    End Sub
+
+End Class
