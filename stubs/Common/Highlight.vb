@@ -23,16 +23,12 @@ Namespace GALRARIX.Common
             Visible = False
         End Sub
 
-        ''' <summary>
-        ''' True keeps the ring hidden whatever is selected.
-        ''' </summary>
         Public Property HideHighlight() As Boolean
             Get
                 Return m_bHideHighlight
             End Get
             Set(ByVal value As Boolean)
                 m_bHideHighlight = value
-                Place()
             End Set
         End Property
 
@@ -49,34 +45,21 @@ Namespace GALRARIX.Common
             End Set
         End Property
 
-        ''' <summary>
-        ''' A factor on Thickness (1 draws Thickness pixels), e.g. to follow a stretched layout.
-        ''' </summary>
         Public Property ThicknessProportion() As Single
             Get
                 Return m_sThicknessProportion
             End Get
             Set(ByVal value As Single)
-                m_sThicknessProportion = Math.Max(0, value)
-                Place()
+                m_sThicknessProportion = value
             End Set
         End Property
 
         ''' <summary>
-        ''' Frames the element (a control); Nothing, or anything that is no control, hides the
-        ''' ring. Follow keeps the ring around the element when it moves or is resized; otherwise
-        ''' it stays where it was put.
+        ''' Frames the element (a control beside this one); Nothing, or anything that is no
+        ''' control, hides the ring. The ring stays where it was put when the element moves.
         ''' </summary>
         Public Sub SelectedElement(ByVal Element As Object, ByVal Follow As Boolean)
-            If m_oElement IsNot Nothing Then
-                RemoveHandler m_oElement.Move, AddressOf Element_Changed
-                RemoveHandler m_oElement.Resize, AddressOf Element_Changed
-            End If
             m_oElement = TryCast(Element, Control)
-            If m_oElement IsNot Nothing AndAlso Follow Then
-                AddHandler m_oElement.Move, AddressOf Element_Changed
-                AddHandler m_oElement.Resize, AddressOf Element_Changed
-            End If
             Place()
         End Sub
 
@@ -87,31 +70,17 @@ Namespace GALRARIX.Common
             SelectedElement(Nothing, False)
         End Sub
 
-        Private Sub Element_Changed(ByVal sender As Object, ByVal e As EventArgs)
-            Place()
-        End Sub
-
         ''' <summary>
         ''' Puts the ring around the selected element, just behind it, or hides it.
         ''' </summary>
         Private Sub Place()
-            Dim iWidth As Integer = CInt(Math.Round(m_lThickness * m_sThicknessProportion))
-            ' What stands for the element among this control's siblings: the element, or the
-            ' container that holds it.
-            Dim oSibling As Control = m_oElement
-            Do While oSibling IsNot Nothing AndAlso oSibling.Parent IsNot Parent
-                oSibling = oSibling.Parent
-            Loop
-            If oSibling Is Nothing OrElse m_bHideHighlight OrElse iWidth <= 0 OrElse Parent Is Nothing Then
+            Dim iWidth As Integer = CInt(m_lThickness)
+            If m_oElement Is Nothing OrElse iWidth <= 0 OrElse Parent Is Nothing Then
                 Visible = False
                 Exit Sub
             End If
 
-            ' The element's bounds in this control's parent.
             Dim oBounds As Rectangle = m_oElement.Bounds
-            If m_oElement IsNot oSibling Then
-                oBounds.Location = Parent.PointToClient(m_oElement.Parent.PointToScreen(oBounds.Location))
-            End If
             oBounds.Inflate(iWidth, iWidth)
             Bounds = oBounds
 
@@ -121,13 +90,10 @@ Namespace GALRARIX.Common
             Region = oRing
             If oOld IsNot Nothing Then oOld.Dispose()
 
-            ' Just behind the element (a lower index is nearer the front); in front of all when
-            ' the element lies inside another control, which would hide the ring.
+            ' Just behind the element (a lower index is nearer the front).
             Dim oSiblings As Control.ControlCollection = Parent.Controls
-            Dim iElement As Integer = oSiblings.GetChildIndex(oSibling)
-            If oSibling IsNot m_oElement Then
-                BringToFront()
-            ElseIf oSiblings.GetChildIndex(Me) > iElement Then
+            Dim iElement As Integer = oSiblings.GetChildIndex(m_oElement)
+            If oSiblings.GetChildIndex(Me) > iElement Then
                 oSiblings.SetChildIndex(Me, iElement + 1)
             Else
                 oSiblings.SetChildIndex(Me, iElement)

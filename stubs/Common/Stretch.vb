@@ -18,18 +18,15 @@ Namespace GALRARIX.Common
         End Class
 
         Private m_oForm As Form
-        Private m_aoLeaveOut As Control()
         Private m_oRecordedSize As Size
         Private m_oControls As New List(Of ControlRecord)
         Private m_oShapes As New Dictionary(Of PowerPacks.RectangleShape, Rectangle)
 
         ''' <summary>
-        ''' LeaveOut: controls (with their children) that keep their bounds and font; Nothing
-        ''' stretches them all.
+        ''' Every control is stretched (LeaveOut is always Nothing here).
         ''' </summary>
         Public Sub New(ByVal Form As Form, ByVal LeaveOut As Control())
             m_oForm = Form
-            m_aoLeaveOut = If(LeaveOut, New Control() {})
         End Sub
 
         ''' <summary>
@@ -44,11 +41,11 @@ Namespace GALRARIX.Common
         End Sub
 
         ''' <summary>
-        ''' Scales the recorded layout to the client size ToSize (Nothing: the form's current
-        ''' one): bounds by the width and height factors, fonts by the smaller of the two.
+        ''' Scales the recorded layout to the form's client size (ToSize is always Nothing here):
+        ''' bounds by the width and height factors, fonts by the smaller of the two.
         ''' </summary>
         Public Sub StretchProps(ByVal ToSize As Size?)
-            Dim oSize As Size = If(ToSize.HasValue, ToSize.Value, m_oForm.ClientSize)
+            Dim oSize As Size = m_oForm.ClientSize
             ' A minimised form has no client area to stretch to.
             If m_oRecordedSize.Width <= 0 OrElse m_oRecordedSize.Height <= 0 OrElse oSize.Width <= 0 OrElse oSize.Height <= 0 Then Exit Sub
 
@@ -57,7 +54,7 @@ Namespace GALRARIX.Common
             Dim fFont As Single = Math.Min(fX, fY)
             For Each oRecord As ControlRecord In m_oControls
                 Dim fFontSize As Single = Math.Max(1.0F, oRecord.Font.Size * fFont)
-                If oRecord.Control.Font.Size <> fFontSize OrElse Not oRecord.Control.Font.FontFamily.Equals(oRecord.Font.FontFamily) Then
+                If oRecord.Control.Font.Size <> fFontSize Then
                     oRecord.Control.Font = New Font(oRecord.Font.FontFamily, fFontSize, oRecord.Font.Style, oRecord.Font.Unit, oRecord.Font.GdiCharSet)
                 End If
                 oRecord.Control.Bounds = Scaled(oRecord.Bounds, fX, fY)
@@ -76,7 +73,7 @@ Namespace GALRARIX.Common
         Private Sub Record(ByVal Parent As Control)
             For Each oControl As Control In Parent.Controls
                 ' A Highlight places itself around its element, so it is left to do so.
-                If Array.IndexOf(m_aoLeaveOut, oControl) < 0 AndAlso Not TypeOf oControl Is Highlight Then
+                If Not TypeOf oControl Is Highlight Then
                     m_oControls.Add(New ControlRecord With {.Control = oControl, .Bounds = oControl.Bounds, .Font = oControl.Font})
                     Dim oContainer As PowerPacks.ShapeContainer = TryCast(oControl, PowerPacks.ShapeContainer)
                     If oContainer IsNot Nothing Then

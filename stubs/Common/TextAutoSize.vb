@@ -7,15 +7,12 @@ Namespace GALRARIX.Common
     ''' </summary>
     Public Class TextAutoSize
 
-        Private m_bWordWrap As Boolean
         Private m_aoLabels As Label()
 
         ''' <summary>
-        ''' WordWrap lets a text break over lines to fit its label's width; otherwise it is
-        ''' measured on one line.
+        ''' Each text is measured on one line (WordWrap is always False here).
         ''' </summary>
         Public Sub New(ByVal WordWrap As Boolean, ByVal ParamArray Labels() As Label)
-            m_bWordWrap = WordWrap
             m_aoLabels = If(Labels, New Label() {})
         End Sub
 
@@ -60,13 +57,8 @@ Namespace GALRARIX.Common
         Private Function Fits(ByVal Label As Label, ByVal FontSize As Single, ByVal Room As Size) As Boolean
             Dim eFlags As TextFormatFlags = TextFormatFlags.Default
             If Not Label.UseMnemonic Then eFlags = eFlags Or TextFormatFlags.NoPrefix
-            Dim oLimit As Size = Size.Empty
-            If m_bWordWrap Then
-                eFlags = eFlags Or TextFormatFlags.WordBreak
-                oLimit = New Size(Room.Width, Integer.MaxValue)
-            End If
             Using oFont As New Font(Label.Font.FontFamily, FontSize, Label.Font.Style, Label.Font.Unit, Label.Font.GdiCharSet)
-                Dim oNeeded As Size = TextRenderer.MeasureText(Label.Text, oFont, oLimit, eFlags)
+                Dim oNeeded As Size = TextRenderer.MeasureText(Label.Text, oFont, Size.Empty, eFlags)
                 Return oNeeded.Width <= Room.Width AndAlso oNeeded.Height <= Room.Height
             End Using
         End Function

@@ -43,7 +43,7 @@ Namespace GALRARIX.LED
                 Return m_alParts
             End Get
             Set(ByVal value As Long())
-                m_alParts = If(value, New Long() {})
+                m_alParts = value
                 Invalidate()
             End Set
         End Property
@@ -58,16 +58,12 @@ Namespace GALRARIX.LED
             End Set
         End Property
 
-        ''' <summary>
-        ''' False leaves the separators' places empty.
-        ''' </summary>
         Public Property ShowSeparators() As Boolean
             Get
                 Return m_bShowSeparators
             End Get
             Set(ByVal value As Boolean)
                 m_bShowSeparators = value
-                Invalidate()
             End Set
         End Property
 
@@ -77,13 +73,10 @@ Namespace GALRARIX.LED
             End Get
             Set(ByVal value As TextModeEnum)
                 m_eTextMode = value
-                Invalidate()
             End Set
         End Property
 
         Protected Overrides Function Places() As String
-            If m_alParts.Length = 0 Then Return Text
-
             ' The Text's pieces fill the parts from the right, so "45" with two parts is seconds. A
             ' longer piece gets more places rather than being cut.
             Dim asPieces As String() = Text.Split(":"c)
@@ -103,7 +96,7 @@ Namespace GALRARIX.LED
         End Function
 
         Protected Overrides Sub DrawSeparator(ByVal g As Graphics, ByVal Cell As RectangleF, ByVal DotColor As Color)
-            If m_bShowSeparators Then MyBase.DrawSeparator(g, Cell, m_oSeparatorColor)
+            MyBase.DrawSeparator(g, Cell, m_oSeparatorColor)
         End Sub
 
     End Class

@@ -10,8 +10,6 @@ Namespace GALRARIX.Options
         Private m_oStore As OptionStore
         ' Each control with the option name it was added with.
         Private m_oNames As New Dictionary(Of ColorSelect, String)
-        ' Put before each name; set by the last load.
-        Private m_sPrefix As String = ""
 
         Public Sub New(ByVal Store As OptionStore)
             m_oStore = Store
@@ -22,26 +20,24 @@ Namespace GALRARIX.Options
             m_oNames(Control) = Name
         End Sub
 
-        ''' <summary>Fills every added control from the store option named Prefix &amp; its name.</summary>
+        ''' <summary>Fills every added control from the store option of its name (Prefix is always "").</summary>
         Public Sub LoadFromStore(ByVal Prefix As String)
-            m_sPrefix = Prefix
             For Each oPair As KeyValuePair(Of ColorSelect, String) In m_oNames
-                oPair.Key.SelectedColor = m_oStore.Color(Prefix & oPair.Value)
+                oPair.Key.SelectedColor = m_oStore.Color(oPair.Value)
             Next
         End Sub
 
         ''' <summary>Puts every added option's default back, in the store and in its control.</summary>
         Public Sub LoadFromDefaults(ByVal Prefix As String)
-            m_sPrefix = Prefix
             For Each oPair As KeyValuePair(Of ColorSelect, String) In m_oNames
-                Dim oColor As Color = m_oStore.ColorDefault(Prefix & oPair.Value)
-                m_oStore.Color(Prefix & oPair.Value) = oColor
+                Dim oColor As Color = m_oStore.ColorDefault(oPair.Value)
+                m_oStore.Color(oPair.Value) = oColor
                 oPair.Key.SelectedColor = oColor
             Next
         End Sub
 
         Private Sub Control_SelectedColorChanged(ByRef sender As ColorSelect, ByVal NewColor As Color)
-            m_oStore.Color(m_sPrefix & m_oNames(sender)) = NewColor
+            m_oStore.Color(m_oNames(sender)) = NewColor
         End Sub
 
     End Class

@@ -10,8 +10,6 @@ Namespace GALRARIX.Options
         Private m_oStore As OptionStore
         ' Each control with the option name it was added with.
         Private m_oNames As New Dictionary(Of KeySelect, String)
-        ' Put before each name; set by the last load.
-        Private m_sPrefix As String = ""
 
         Public Sub New(ByVal Store As OptionStore)
             m_oStore = Store
@@ -22,26 +20,24 @@ Namespace GALRARIX.Options
             m_oNames(Control) = Name
         End Sub
 
-        ''' <summary>Fills every added control from the store option named Prefix &amp; its name.</summary>
+        ''' <summary>Fills every added control from the store option of its name (Prefix is always "").</summary>
         Public Sub LoadFromStore(ByVal Prefix As String)
-            m_sPrefix = Prefix
             For Each oPair As KeyValuePair(Of KeySelect, String) In m_oNames
-                oPair.Key.KeyCode = m_oStore.Key(Prefix & oPair.Value)
+                oPair.Key.KeyCode = m_oStore.Key(oPair.Value)
             Next
         End Sub
 
         ''' <summary>Puts every added option's default back, in the store and in its control.</summary>
         Public Sub LoadFromDefaults(ByVal Prefix As String)
-            m_sPrefix = Prefix
             For Each oPair As KeyValuePair(Of KeySelect, String) In m_oNames
-                Dim eKey As Keys = m_oStore.KeyDefault(Prefix & oPair.Value)
-                m_oStore.Key(Prefix & oPair.Value) = eKey
+                Dim eKey As Keys = m_oStore.KeyDefault(oPair.Value)
+                m_oStore.Key(oPair.Value) = eKey
                 oPair.Key.KeyCode = eKey
             Next
         End Sub
 
         Private Sub Control_KeyCodeChanged(ByRef sender As KeySelect, ByVal NewKey As Keys)
-            m_oStore.Key(m_sPrefix & m_oNames(sender)) = NewKey
+            m_oStore.Key(m_oNames(sender)) = NewKey
         End Sub
 
     End Class

@@ -4,8 +4,8 @@ Imports System.Globalization
 Namespace GALRARIX.Options
 
     ''' <summary>
-    ''' A label and boxes for minutes and seconds (and hours, when MaxHours is above zero). Each
-    ''' part is held within its Max property; typing in a box changes Time at once.
+    ''' A label and boxes for minutes and seconds. Each part is held within its Max property;
+    ''' typing in a box changes Time at once.
     ''' </summary>
     Public Class TimeSelect
         Inherits UserControl
@@ -13,10 +13,8 @@ Namespace GALRARIX.Options
         Public Event TimeChanged(ByRef sender As TimeSelect, ByVal NewTime As TimeSpan)
 
         Private m_oLabel As New Label
-        Private m_oHours As New TextBox
         Private m_oMinutes As New TextBox
         Private m_oSeconds As New TextBox
-        Private m_oColonHours As New Label
         Private m_oColonMinutes As New Label
         Private m_tsTime As TimeSpan = TimeSpan.Zero
         Private m_lMaxHours As Long = 0
@@ -32,15 +30,13 @@ Namespace GALRARIX.Options
 
         Public Sub New()
             m_oLabel.TextAlign = ContentAlignment.MiddleLeft
-            m_oColonHours.Text = ":"
             m_oColonMinutes.Text = ":"
-            m_oColonHours.TextAlign = ContentAlignment.MiddleCenter
             m_oColonMinutes.TextAlign = ContentAlignment.MiddleCenter
-            For Each oPart As Label In New Label() {m_oLabel, m_oColonHours, m_oColonMinutes}
+            For Each oPart As Label In New Label() {m_oLabel, m_oColonMinutes}
                 oPart.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
             Next
-            Me.Controls.AddRange(New Control() {m_oLabel, m_oHours, m_oColonHours, m_oMinutes, m_oColonMinutes, m_oSeconds})
-            For Each oBox As TextBox In New TextBox() {m_oHours, m_oMinutes, m_oSeconds}
+            Me.Controls.AddRange(New Control() {m_oLabel, m_oMinutes, m_oColonMinutes, m_oSeconds})
+            For Each oBox As TextBox In New TextBox() {m_oMinutes, m_oSeconds}
                 oBox.TextAlign = HorizontalAlignment.Center
                 oBox.BorderStyle = BorderStyle.FixedSingle
                 ' Neither top nor bottom, so the box stays centred when the height changes.
@@ -60,7 +56,6 @@ Namespace GALRARIX.Options
             End Get
             Set(ByVal value As Long)
                 m_lBoxWidthHours = value
-                Arrange()
             End Set
         End Property
 
@@ -98,7 +93,7 @@ Namespace GALRARIX.Options
                 Return m_oMinutes.Font
             End Get
             Set(ByVal value As Font)
-                For Each oPart As Control In New Control() {m_oHours, m_oColonHours, m_oMinutes, m_oColonMinutes, m_oSeconds}
+                For Each oPart As Control In New Control() {m_oMinutes, m_oColonMinutes, m_oSeconds}
                     oPart.Font = value
                 Next
                 Arrange()
@@ -115,15 +110,12 @@ Namespace GALRARIX.Options
             End Set
         End Property
 
-        ''' <summary>The most hours; at zero there is no hours box.</summary>
         Public Property MaxHours() As Long
             Get
                 Return m_lMaxHours
             End Get
             Set(ByVal value As Long)
-                m_lMaxHours = Math.Max(value, 0)
-                Arrange()
-                Me.Time = m_tsTime
+                m_lMaxHours = value
             End Set
         End Property
 
@@ -167,15 +159,10 @@ Namespace GALRARIX.Options
                 Return m_tsTime
             End Get
             Set(ByVal value As TimeSpan)
-                Dim lHours, lMinutes As Long
-                Dim dSeconds As Decimal
                 If value < TimeSpan.Zero Then value = TimeSpan.Zero
                 Dim dTotal As Decimal = CDec(value.Ticks) / TimeSpan.TicksPerSecond
-                If m_lMaxHours > 0 Then lHours = CLng(Math.Floor(dTotal / 3600D))
-                dTotal -= lHours * 3600D
-                lMinutes = CLng(Math.Floor(dTotal / 60D))
-                dSeconds = dTotal - lMinutes * 60D
-                SetTime(lHours, lMinutes, dSeconds)
+                Dim lMinutes As Long = CLng(Math.Floor(dTotal / 60D))
+                SetTime(lMinutes, dTotal - lMinutes * 60D)
                 ShowTime()
             End Set
         End Property
@@ -213,12 +200,11 @@ Namespace GALRARIX.Options
         ''' Holds each part within its maximum, cuts the seconds to SecondsDecimals, and raises
         ''' TimeChanged if the time differs.
         ''' </summary>
-        Private Sub SetTime(ByVal Hours As Long, ByVal Minutes As Long, ByVal Seconds As Decimal)
+        Private Sub SetTime(ByVal Minutes As Long, ByVal Seconds As Decimal)
             Dim dScale As Decimal = CDec(Math.Pow(10, m_iSecondsDecimals))
-            Hours = Math.Min(Hours, m_lMaxHours)
             Minutes = Math.Min(Minutes, m_lMaxMinutes)
             Seconds = Math.Min(Decimal.Truncate(Seconds * dScale) / dScale, m_dMaxSeconds)
-            Dim tsTime As New TimeSpan(CLng((Hours * 3600D + Minutes * 60D + Seconds) * TimeSpan.TicksPerSecond))
+            Dim tsTime As New TimeSpan(CLng((Minutes * 60D + Seconds) * TimeSpan.TicksPerSecond))
             If tsTime = m_tsTime Then Exit Sub
             m_tsTime = tsTime
             RaiseEvent TimeChanged(Me, tsTime)
@@ -227,15 +213,11 @@ Namespace GALRARIX.Options
         ''' <summary>Fills the boxes from Time.</summary>
         Private Sub ShowTime()
             Dim dTotal As Decimal = CDec(m_tsTime.Ticks) / TimeSpan.TicksPerSecond
-            Dim lHours As Long = 0
-            If m_lMaxHours > 0 Then lHours = CLng(Math.Floor(dTotal / 3600D))
-            dTotal -= lHours * 3600D
             Dim lMinutes As Long = CLng(Math.Floor(dTotal / 60D))
             Dim dSeconds As Decimal = dTotal - lMinutes * 60D
             Dim sSecondsFormat As String = "00"
             If m_iSecondsDecimals > 0 Then sSecondsFormat &= "." & New String("0"c, m_iSecondsDecimals)
             m_bShowing = True
-            m_oHours.Text = lHours.ToString(CultureInfo.CurrentCulture)
             m_oMinutes.Text = lMinutes.ToString("00", CultureInfo.CurrentCulture)
             m_oSeconds.Text = dSeconds.ToString(sSecondsFormat, CultureInfo.CurrentCulture)
             m_bShowing = False
@@ -244,19 +226,10 @@ Namespace GALRARIX.Options
         ' Placed when a property changes; the anchors follow later resizing, and the form's
         ' scaling scales the parts along with the control.
         Private Sub Arrange()
-            Dim bHours As Boolean = m_lMaxHours > 0
             Dim iColonWidth As Integer = TextRenderer.MeasureText(":", m_oMinutes.Font, Size.Empty, TextFormatFlags.NoPadding).Width + 2
             Dim iBoxTop As Integer = Math.Max((Me.Height - m_oMinutes.Height) \ 2, 0)
             Dim iLeft As Integer = CInt(m_lLabelWidth)
             m_oLabel.SetBounds(0, 0, iLeft, Me.Height)
-            m_oHours.Visible = bHours
-            m_oColonHours.Visible = bHours
-            If bHours Then
-                m_oHours.SetBounds(iLeft, iBoxTop, CInt(m_lBoxWidthHours), m_oHours.Height)
-                iLeft += CInt(m_lBoxWidthHours)
-                m_oColonHours.SetBounds(iLeft, 0, iColonWidth, Me.Height)
-                iLeft += iColonWidth
-            End If
             m_oMinutes.SetBounds(iLeft, iBoxTop, CInt(m_lBoxWidthMinutes), m_oMinutes.Height)
             iLeft += CInt(m_lBoxWidthMinutes)
             m_oColonMinutes.SetBounds(iLeft, 0, iColonWidth, Me.Height)
@@ -276,7 +249,7 @@ Namespace GALRARIX.Options
                 oBehind = oBehind.Parent
             End While
             If oBack.A < 255 Then oBack = SystemColors.Window
-            For Each oBox As TextBox In New TextBox() {m_oHours, m_oMinutes, m_oSeconds}
+            For Each oBox As TextBox In New TextBox() {m_oMinutes, m_oSeconds}
                 oBox.BackColor = oBack
                 oBox.ForeColor = Me.ForeColor
             Next
@@ -284,13 +257,12 @@ Namespace GALRARIX.Options
 
         Private Sub Box_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
             If m_bShowing Then Exit Sub
-            Dim lHours, lMinutes As Long
+            Dim lMinutes As Long
             Dim dSeconds As Decimal
             ' A box that is empty or can't be read counts as zero until it is left.
-            If m_lMaxHours > 0 Then Long.TryParse(m_oHours.Text, NumberStyles.None, CultureInfo.CurrentCulture, lHours)
             Long.TryParse(m_oMinutes.Text, NumberStyles.None, CultureInfo.CurrentCulture, lMinutes)
             Decimal.TryParse(m_oSeconds.Text, NumberStyles.AllowDecimalPoint, CultureInfo.CurrentCulture, dSeconds)
-            SetTime(lHours, lMinutes, dSeconds)
+            SetTime(lMinutes, dSeconds)
         End Sub
 
         Private Sub Box_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)

@@ -39,9 +39,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             End Set
         End Property
 
-        ''' <summary>
-        ''' The form printed when Print is given none.
-        ''' </summary>
         Public Property Form() As Form
             Get
                 Return m_oForm
@@ -51,9 +48,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             End Set
         End Property
 
-        ''' <summary>
-        ''' To the printer, to a preview window, or to the file PrintFileName.
-        ''' </summary>
         Public Property PrintAction() As PrintAction
             Get
                 Return m_ePrintAction
@@ -64,8 +58,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Property
 
         ''' <summary>
-        ''' The printer and its page settings (DefaultPageSettings, e.g. Landscape). Nothing prints
-        ''' with the default printer's settings.
+        ''' The printer and its page settings (DefaultPageSettings, e.g. Landscape).
         ''' </summary>
         Public Property PrinterSettings() As PrinterSettings
             Get
@@ -86,36 +79,19 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Property
 
         ''' <summary>
-        ''' Prints an image of the form's client area (the one PrintOption there is; Form Nothing:
-        ''' the Form property's) as PrintAction says.
+        ''' Prints an image of the form's client area (the one PrintOption there is) on the
+        ''' printer of PrinterSettings.
         ''' </summary>
         Public Sub Print(ByVal Form As Form, ByVal [Option] As PrintOption)
-            Dim oForm As Form = If(Form, m_oForm)
-            If oForm Is Nothing Then Throw New ArgumentNullException("Form")
-
-            Using oImage As Bitmap = TakeImage(oForm), oDocument As New PrintDocument
-                Dim oSettings As PrinterSettings = If(m_oPrinterSettings, New PrinterSettings)
-                If m_ePrintAction = PrintAction.PrintToFile Then
-                    ' A copy, so the held settings don't keep printing to the file.
-                    oSettings = CType(oSettings.Clone(), PrinterSettings)
-                    oSettings.PrintToFile = True
-                    oSettings.PrintFileName = m_sPrintFileName
-                End If
+            Using oImage As Bitmap = TakeImage(Form), oDocument As New PrintDocument
                 oDocument.DocumentName = m_sDocumentName
-                oDocument.PrinterSettings = oSettings
-                oDocument.DefaultPageSettings = CType(oSettings.DefaultPageSettings.Clone(), PageSettings)
+                oDocument.PrinterSettings = m_oPrinterSettings
+                oDocument.DefaultPageSettings = CType(m_oPrinterSettings.DefaultPageSettings.Clone(), PageSettings)
                 AddHandler oDocument.PrintPage, Sub(ByVal sender As Object, ByVal e As PrintPageEventArgs)
                                                     DrawFitted(e.Graphics, oImage, e.MarginBounds)
                                                     e.HasMorePages = False
                                                 End Sub
-                If m_ePrintAction = PrintAction.PrintToPreview Then
-                    Using oPreview As New PrintPreviewDialog
-                        oPreview.Document = oDocument
-                        oPreview.ShowDialog(oForm)
-                    End Using
-                Else
-                    oDocument.Print()
-                End If
+                oDocument.Print()
             End Using
         End Sub
 
@@ -135,7 +111,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Dim oImage As New Bitmap(Math.Max(1, Form.ClientSize.Width), Math.Max(1, Form.ClientSize.Height))
             Using g As Graphics = Graphics.FromImage(oImage)
                 g.Clear(Form.BackColor)
-                If Form.BackgroundImage IsNot Nothing Then g.DrawImage(Form.BackgroundImage, Form.ClientRectangle)
             End Using
             DrawChildren(oImage, Form, Point.Empty)
             Return oImage
@@ -154,12 +129,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                     Using oPart As New Bitmap(oChild.Width, oChild.Height)
                         oChild.DrawToBitmap(oPart, New Rectangle(0, 0, oChild.Width, oChild.Height))
                         Using g As Graphics = Graphics.FromImage(Image)
-                            ' A control shaped by a Region shows only that.
-                            If oChild.Region IsNot Nothing Then
-                                Dim oClip As Region = oChild.Region.Clone()
-                                oClip.Translate(oAt.X, oAt.Y)
-                                g.Clip = oClip
-                            End If
                             g.DrawImage(oPart, oAt.X, oAt.Y, oPart.Width, oPart.Height)
                         End Using
                     End Using

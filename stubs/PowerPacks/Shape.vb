@@ -36,9 +36,9 @@ Namespace Microsoft.VisualBasic.PowerPacks
         End Sub
 
         ''' <summary>
-        ''' Draws the shape in its container's coordinates; Selected when it is the entered shape.
+        ''' Draws the shape in its container's coordinates.
         ''' </summary>
-        Friend MustOverride Sub Draw(ByVal g As Graphics, ByVal Selected As Boolean)
+        Friend MustOverride Sub Draw(ByVal g As Graphics)
 
         ''' <summary>
         ''' Whether a click at the point (container coordinates) hits the shape.

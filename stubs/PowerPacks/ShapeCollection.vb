@@ -25,12 +25,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
             m_oOwner.Invalidate()
         End Sub
 
-        Protected Overrides Sub RemoveItem(ByVal Index As Integer)
-            Me(Index).SetParent(Nothing)
-            MyBase.RemoveItem(Index)
-            m_oOwner.Invalidate()
-        End Sub
-
     End Class
 
 End Namespace

@@ -30,7 +30,7 @@ Namespace Microsoft.VisualBasic.PowerPacks
             e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
             ' Last first, so the first shape ends up on top.
             For i As Integer = m_oShapes.Count - 1 To 0 Step -1
-                m_oShapes(i).Draw(e.Graphics, m_oShapes(i) Is m_oEntered AndAlso Focused)
+                m_oShapes(i).Draw(e.Graphics)
             Next
         End Sub
 
@@ -49,7 +49,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Next
             If oHit IsNot m_oEntered Then
                 m_oEntered = oHit
-                Invalidate()
                 If oHit IsNot Nothing Then oHit.RaiseEnter()
             End If
             MyBase.OnMouseDown(e)
@@ -58,7 +57,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             ' Coming back later enters the shape anew.
             m_oEntered = Nothing
-            Invalidate()
             MyBase.OnLeave(e)
         End Sub
 
