@@ -28,19 +28,20 @@ Module modScoreboard
         Dim oOptions As New OptionStore
         Dim sSound As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "Sounds", "buzzer.wav")
 
-        'Keys, each distinct, and none of them F11 (full screen)
+        'Keys, each distinct, and none of them F11 (full screen); the score keys are no digits,
+        'which the Control Screen's time selector takes and hands on
         oOptions.AddKey("StartStopClock", Keys.C)
         oOptions.AddKey("ResetClock", Keys.R)
         oOptions.AddKey("GameClockSwitch", Keys.G)
         oOptions.AddKey("Buzzer", Keys.B)
         oOptions.AddKey("ShowScorePhrase", Keys.S)
-        oOptions.AddKey("Court1Team1Plus1", Keys.D1)
-        oOptions.AddKey("Court1Team2Plus1", Keys.D2)
+        oOptions.AddKey("Court1Team1Plus1", Keys.F1)
+        oOptions.AddKey("Court1Team2Plus1", Keys.F2)
         oOptions.AddKey("PossCourt1Team1", Keys.Up)
         oOptions.AddKey("PossCourt1None", Keys.Left)
         oOptions.AddKey("PossCourt1Team2", Keys.Down)
-        oOptions.AddKey("Court2Team1Plus1", Keys.D3)
-        oOptions.AddKey("Court2Team2Plus1", Keys.D4)
+        oOptions.AddKey("Court2Team1Plus1", Keys.F3)
+        oOptions.AddKey("Court2Team2Plus1", Keys.F4)
         oOptions.AddKey("PossCourt2Team1", Keys.Home)
         oOptions.AddKey("PossCourt2None", Keys.Right)
         oOptions.AddKey("PossCourt2Team2", Keys.End)
