@@ -436,16 +436,28 @@ Friend Class frmScoreboard
     ''' </summary>
     Friend Sub BuzzerStart()
         If m_oBuzzer Is Nothing AndAlso IO.File.Exists(SBOptions.Sound("Buzzer")) Then
-            m_oBuzzer = New Media.SoundPlayer(SBOptions.Sound("Buzzer"))
-            m_oBuzzer.PlayLooping()
+            Dim oPlayer As New Media.SoundPlayer(SBOptions.Sound("Buzzer"))
+            m_oBuzzer = oPlayer
+            Threading.ThreadPool.QueueUserWorkItem(Sub() BuzzerLoop(oPlayer))
         End If
     End Sub
 
+    ''' <summary>
+    ''' Plays the buzzer again and again while m_oBuzzer holds the player of this loop. A player
+    ''' sounds once only (Mono), so each play takes a new one.
+    ''' </summary>
+    Private Sub BuzzerLoop(ByVal oPlayer As Media.SoundPlayer)
+        Dim oNext As Media.SoundPlayer = oPlayer
+        Do
+            oPlayer = oNext
+            oPlayer.PlaySync()
+            oNext = New Media.SoundPlayer(oPlayer.SoundLocation)
+        Loop While Threading.Interlocked.CompareExchange(m_oBuzzer, oNext, oPlayer) Is oPlayer
+    End Sub
+
     Friend Sub BuzzerStop()
-        If Not m_oBuzzer Is Nothing Then
-            m_oBuzzer.Stop()
-            m_oBuzzer = Nothing
-        End If
+        Dim oPlayer As Media.SoundPlayer = Threading.Interlocked.Exchange(m_oBuzzer, Nothing)
+        If Not oPlayer Is Nothing Then oPlayer.Stop()
     End Sub
 
     Private Sub PlaySound(ByVal sName As String)

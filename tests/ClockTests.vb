@@ -20,6 +20,12 @@ Public Class ClockTests
         Click(Controller().btnPeriodReset)
         Assert.That(Controller().ledtPeriodTime.Text, [Is].EqualTo("10:00"))
 
+        ' Typing a time into the selector hands its keys on to the scoreboard; they change no score.
+        For Each eKey As Keys In New Keys() {Keys.D0, Keys.D1, Keys.D2, Keys.D3, Keys.D4, Keys.NumPad3, Keys.Decimal, Keys.OemPeriod, Keys.Back, Keys.Delete}
+            PressKey(Controller(), eKey)
+        Next
+        Assert.That(Scoreboard().hScoreCourt1Team1.Value + Scoreboard().hScoreCourt1Team2.Value + _
+                    Scoreboard().hScoreCourt2Team1.Value + Scoreboard().hScoreCourt2Team2.Value, [Is].EqualTo(0))
         Controller().tsPeriodTime.Time = TimeSpan.FromSeconds(1)
         Click(Controller().btnPeriodSet)
         PressKey(Controller(), SBOptions.Key("StartStopClock"))
@@ -82,6 +88,8 @@ Public Class ClockTests
         Raise(Controller().btnBuzzer, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         Assert.That(PrivateField(Scoreboard(), "m_oBuzzer"), [Is].Not.Null)
         Raise(Controller().btnBuzzer, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        ' Released, the loop of plays ends and starts no new one.
+        Wait(300)
         Assert.That(PrivateField(Scoreboard(), "m_oBuzzer"), [Is].Null)
 
         Raise(Controller(), "OnKeyDown", New KeyEventArgs(SBOptions.Key("Buzzer")))
