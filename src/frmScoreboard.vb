@@ -444,16 +444,33 @@ Friend Class frmScoreboard
 
     ''' <summary>
     ''' Plays the buzzer again and again while m_oBuzzer holds the player of this loop. A player
-    ''' sounds once only (Mono), so each play takes a new one.
+    ''' sounds once only (Mono), so each play takes a new one. Mono's PlaySync returns as soon as
+    ''' the sound is handed on, so the next play waits until the sound's length has passed.
     ''' </summary>
     Private Sub BuzzerLoop(ByVal oPlayer As Media.SoundPlayer)
         Dim oNext As Media.SoundPlayer = oPlayer
+        Dim tsLength As TimeSpan = SoundLength(oPlayer.SoundLocation)
         Do
             oPlayer = oNext
+            Dim oWatch As Stopwatch = Stopwatch.StartNew()
             oPlayer.PlaySync()
+            Dim tsLeft As TimeSpan = tsLength - oWatch.Elapsed
+            If tsLeft > TimeSpan.Zero Then Threading.Thread.Sleep(tsLeft)
             oNext = New Media.SoundPlayer(oPlayer.SoundLocation)
         Loop While Threading.Interlocked.CompareExchange(m_oBuzzer, oNext, oPlayer) Is oPlayer
     End Sub
+
+    ''' <summary>
+    ''' The length of a WAV file's sound: what follows its 44-byte header, over the bytes a second
+    ''' that the header gives at offset 28.
+    ''' </summary>
+    Private Function SoundLength(ByVal sFile As String) As TimeSpan
+        Dim bHeader(31) As Byte
+        Using oFile As IO.FileStream = IO.File.OpenRead(sFile)
+            oFile.Read(bHeader, 0, bHeader.Length)
+            Return TimeSpan.FromSeconds((oFile.Length - 44) / Math.Max(BitConverter.ToInt32(bHeader, 28), 1))
+        End Using
+    End Function
 
     Friend Sub BuzzerStop()
         Dim oPlayer As Media.SoundPlayer = Threading.Interlocked.Exchange(m_oBuzzer, Nothing)

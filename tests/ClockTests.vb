@@ -103,4 +103,27 @@ Public Class ClockTests
         Assert.That(PrivateField(Scoreboard(), "m_oBuzzer"), [Is].Null)
     End Sub
 
+    <Test>
+    Public Sub HeldBuzzerPlaysAgainEachTimeTheSoundsLengthHasPassed()
+        ' ALSA's null device takes each play at once, as a sound server does; each play of the
+        ' 0.6 s buzzer, a new player, still waits for the sound's length before the next.
+        Dim sConfig As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(sConfig, "pcm.!default { type null }")
+        Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", sConfig)
+        Try
+            Dim oPlayers As New HashSet(Of Object)
+            Raise(Controller(), "OnKeyDown", New KeyEventArgs(SBOptions.Key("Buzzer")))
+            Dim oWatch As Stopwatch = Stopwatch.StartNew()
+            Do While oWatch.ElapsedMilliseconds < 1500
+                oPlayers.Add(PrivateField(Scoreboard(), "m_oBuzzer"))
+                Threading.Thread.Sleep(5)
+            Loop
+            Raise(Controller(), "OnKeyUp", New KeyEventArgs(SBOptions.Key("Buzzer")))
+            Assert.That(oPlayers.Count, [Is].InRange(2, 4))
+        Finally
+            Environment.SetEnvironmentVariable("ALSA_CONFIG_PATH", Nothing)
+            IO.File.Delete(sConfig)
+        End Try
+    End Sub
+
 End Class
