@@ -305,8 +305,12 @@ Friend Class frmScoreboard
         Dim sFile As String = SBOptions.Picture(sName)
 
         If Not IO.File.Exists(sFile) Then Return Nothing
-        ' Read from a copy, so the file is not kept locked.
-        Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(sFile)))
+        ' Read from a copy, so the file is not kept locked. A file that is no picture shows none.
+        Try
+            Return Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(sFile)))
+        Catch ex As ArgumentException
+            Return Nothing
+        End Try
     End Function
 
     ''' <summary>

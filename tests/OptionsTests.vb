@@ -14,6 +14,8 @@ Public Class OptionsTests
         Using oLogo As New Bitmap(8, 8)
             oLogo.Save(sLogo, Imaging.ImageFormat.Png)
         End Using
+        Dim sNoPicture As String = IO.Path.Combine(IO.Path.GetTempPath(), "nologo.png")
+        IO.File.WriteAllText(sNoPicture, "not a picture")
 
         WhenDialogShows("frmOptions", Sub(oDialog)
                                           With CType(oDialog, frmOptions)
@@ -21,7 +23,9 @@ Public Class OptionsTests
                                               .csText.SelectedColor = Color.Blue
                                               .udSelectedThickness.Value = 5
                                               .tsCourt1.Text = "North"
+                                              .tsTeamNameCourt1Team1.Text = "Springfield Warriors"
                                               .psTeamLogoHome.Picture = sLogo
+                                              .psTeamLogoVisitor.Picture = sNoPicture
                                               .ssBuzzer.Sound = ""
                                               .tsPossession.Text = "BALL"
                                               .tsTitle.Text = "Finals"
@@ -36,9 +40,13 @@ Public Class OptionsTests
         For Each oForm As Form In New Form() {Scoreboard(), Controller()}
             Assert.That(oForm.Controls("lblTitle").Text, [Is].EqualTo("Finals"))
             Assert.That(oForm.Controls("lblCourt1").Text, [Is].EqualTo("North"))
+            With oForm.Controls("lblCourt1Team1")
+                Assert.That(TextRenderer.MeasureText(.Text, .Font).Width, [Is].AtMost(.ClientSize.Width))
+            End With
             Assert.That(oForm.Controls("lblPossCourt2").Text, [Is].EqualTo("BALL"))
             Assert.That(oForm.Controls("lblCourt2Team2").ForeColor.ToArgb(), [Is].EqualTo(Color.Blue.ToArgb()))
             Assert.That(CType(oForm.Controls("picTeamLogoHome"), PictureBox).Image, [Is].Not.Null)
+            Assert.That(CType(oForm.Controls("picTeamLogoVisitor"), PictureBox).Image, [Is].Null)
             Assert.That(CType(oForm.Controls("ledtPeriodTime"), LEDTime).DigitType, [Is].EqualTo(LEDTypeEnum.FontDigit))
             Assert.That(oForm.Controls("ledtPeriodTime").Text, [Is].EqualTo("12:00"))
         Next

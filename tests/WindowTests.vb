@@ -58,6 +58,11 @@ Public Class WindowTests
         ' The Control Screen passes the arrows on too.
         PressKey(Controller(), SBOptions.Key("PossCourt1Team1"))
         Assert.That(Controller().lblPossCourt1Team1.ForeColor, [Is].EqualTo(SBOptions.Color("PossLights")))
+        ' Also from a display that has the focus: there an arrow is a key, not a move to the next control.
+        Dim oDisplay As Control = Controller().lednCourt1Team1
+        oDisplay.Focus()
+        Dim oArrow As Message = Message.Create(oDisplay.Handle, &H100, New IntPtr(Keys.Down), IntPtr.Zero)
+        Assert.That(oDisplay.PreProcessControlMessage(oArrow), [Is].EqualTo(PreProcessControlState.MessageNeeded))
         PressKey(Controller(), SBOptions.Key("ResetClock"))
         PressKey(Scoreboard(), SBOptions.Key("StartStopClock"))
         Assert.That(Scoreboard().hPeriodTime.Running, [Is].True)

@@ -10,10 +10,14 @@ Namespace GALRARIX.Common
         Private m_aoLabels As Label()
 
         ''' <summary>
-        ''' Each text is measured on one line (WordWrap is always False here).
+        ''' Each text is measured on one line (WordWrap is always False here). A new text in any of
+        ''' the labels fits the group again.
         ''' </summary>
         Public Sub New(ByVal WordWrap As Boolean, ByVal ParamArray Labels() As Label)
             m_aoLabels = If(Labels, New Label() {})
+            For Each oLabel As Label In m_aoLabels
+                AddHandler oLabel.TextChanged, Sub() RefreshFont()
+            Next
         End Sub
 
         ''' <summary>

@@ -134,6 +134,17 @@ Namespace GALRARIX.LED
             Invalidate()
         End Sub
 
+        ''' <summary>
+        ''' The arrows are keys of the form (possession), not moves of the focus to the next control.
+        ''' </summary>
+        Protected Overrides Function IsInputKey(ByVal keyData As Keys) As Boolean
+            Select Case keyData
+                Case Keys.Up, Keys.Down, Keys.Left, Keys.Right
+                    Return True
+            End Select
+            Return MyBase.IsInputKey(keyData)
+        End Function
+
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             Focus()
             MyBase.OnMouseDown(e)
