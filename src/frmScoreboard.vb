@@ -142,12 +142,9 @@ Friend Class frmScoreboard
     End Sub
 
     'Keys
-    Private Sub ArrowKeys_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown, _
-        ledtPeriodTime.PreviewKeyDown, lednPeriod.PreviewKeyDown, _
-        lednCourt1Team1.PreviewKeyDown, lednCourt1Team2.PreviewKeyDown, _
-        lednCourt2Team1.PreviewKeyDown, lednCourt2Team2.PreviewKeyDown
-        ' As on the Control Screen, the arrows are marked as input keys so they raise KeyDown,
-        ' also when a display has taken the focus from a click.
+    Private Sub ArrowKeys_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
+        ' As on the Control Screen, the arrows are marked as input keys so they raise KeyDown; a
+        ' display that has taken the focus from a click takes them as input keys itself.
         If (e.KeyCode = Keys.Left) Or (e.KeyCode = Keys.Right) Or (e.KeyCode = Keys.Up) Or (e.KeyCode = Keys.Down) Then
             e.IsInputKey = True
         End If
@@ -586,7 +583,6 @@ Friend Class frmScoreboard
 
         lblScorePhrase.Text = sPhrases(m_oRandom.Next(sPhrases.Count))
         lblScorePhrase.Visible = True
-        tasScorePhrase.RefreshFont()
         tmrScorePhrase.Stop()
         tmrScorePhrase.Interval = CInt(CDec(SBOptions.Text("ScorePhraseDuration")) * 1000)
         tmrScorePhrase.Start()
