@@ -131,21 +131,21 @@ Friend Class frmOptions
     End Sub
 
     Private Sub btnResetKeys_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnResetKeys.Click
-        Dim a As Integer
+        Dim Response As Integer
 
-        a = MsgBox("Are you sure you want to reset all keys?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Reset All Keys?")
-        If a = MsgBoxResult.Yes Then
+        Response = MsgBox("Are you sure you want to reset all keys?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Reset All Keys?")
+        If Response = MsgBoxResult.Yes Then
             KeyT.LoadFromDefaults("")
         End If
 
     End Sub
 
     Private Sub btnResetColors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetColors.Click
-        Dim a As Integer
+        Dim Response As Integer
 
         'Confirm they want to reset the colors
-        a = MsgBox("Are you sure you want to reset all colors?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Reset All Colors?")
-        If a = MsgBoxResult.Yes Then
+        Response = MsgBox("Are you sure you want to reset all colors?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Reset All Colors?")
+        If Response = MsgBoxResult.Yes Then
 
             'reset the colors
             ColorT.LoadFromDefaults("")
@@ -301,7 +301,7 @@ Friend Class frmOptions
         Dim Response As Integer
 
         'ask if sure
-        Response = MsgBox("Are you sure you want to reset all text?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Reset All Text?")
+        Response = MsgBox("Are you sure you want to reset all text?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Reset All Text?")
 
         If Response = MsgBoxResult.Yes Then
 
