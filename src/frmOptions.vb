@@ -256,7 +256,7 @@ Friend Class frmOptions
         PageOptionStore.Text("TeamNameCourt2Team2") = tsTeamNameCourt2Team2.Text
     End Sub
 
-    Private Sub ksHomeScorePlus1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles ksC1T1ScorePlus1.Load
+    Private Sub ksC1T1ScorePlus1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles ksC1T1ScorePlus1.Load
 
     End Sub
 
