@@ -94,7 +94,7 @@ Friend Class frmController
         m_oStretch = New Common.Stretch(Me, Nothing)
         m_oStretch.RecordProps()
 
-        m_oWindowState = New Common.WindowState("Basketball Scoreboard Dual", _
+        m_oWindowState = New Common.WindowState(cAppName, _
                                                 cWindowName, Me)
         If modScoreboard.SaveWindowState() Then
             ' Loading may resize the form and raise SizeChanged while the TextAutoSize fields are

@@ -21,7 +21,7 @@ Friend Class frmOptions
             ' Copy into SBOptions first, because the save that follows writes SBOptions, not the
             ' working copy.
             SBOptions.Copy(PageOptionStore)
-            SBOptions.SaveToRegistry("Basketball Scoreboard Dual")
+            SBOptions.SaveToRegistry(cAppName)
         End If
 
         ' The instance is disposed on close, so it cannot be shown again; callers need a new
